@@ -16,18 +16,18 @@ Partial Public Class Form1
     ''' All per-round tables use slots 1 to 10 and holes 1 to 18, leaving index 0 unused, and keep
     ''' every value as text as it was read from the file.
     ''' </summary>
-    Dim Rplayer(10) As String
-    Dim Rdate(10) As String
-    Dim RHCP(10) As String
-    Dim RPHCP(10) As String
-    Dim RTBOX(10) As String
-    Dim RCourse(10) As String
-    Dim RClname(10) As String
-    Dim Rmode(10) As String
-    Dim Rpar(10, 18) As String
-    Dim Rextra(10, 18) As String
-    Dim Rputts(10, 18) As String
-    Dim Rstrokes(10, 18) As String
+    Friend Rplayer(10) As String
+    Friend Rdate(10) As String
+    Friend RHCP(10) As String
+    Friend RPHCP(10) As String
+    Friend RTBOX(10) As String
+    Friend RCourse(10) As String
+    Friend RClname(10) As String
+    Friend Rmode(10) As String
+    Friend Rpar(10, 18) As String
+    Friend Rextra(10, 18) As String
+    Friend Rputts(10, 18) As String
+    Friend Rstrokes(10, 18) As String
 
 
 #End Region
