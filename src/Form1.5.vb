@@ -116,7 +116,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
         OpenFD3.InitialDirectory = Environment.CurrentDirectory
         OpenFD3.Title = "Open Round"
@@ -126,7 +126,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
 
         OpenFD4.InitialDirectory = Environment.CurrentDirectory
         OpenFD4.Title = "Open Round"
@@ -136,7 +136,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
         OpenFD5.InitialDirectory = Environment.CurrentDirectory
         OpenFD5.Title = "Open Round"
@@ -146,7 +146,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
 
         OpenFD6.InitialDirectory = Environment.CurrentDirectory
         OpenFD6.Title = "Open Round"
@@ -156,7 +156,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
 
         OpenFD7.InitialDirectory = Environment.CurrentDirectory
         OpenFD7.Title = "Open Round"
@@ -166,7 +166,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
 
         OpenFD8.InitialDirectory = Environment.CurrentDirectory
         OpenFD8.Title = "Open Round"
@@ -186,7 +186,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         OpenFD10.InitialDirectory = Environment.CurrentDirectory
         OpenFD10.Title = "Open Round"
         OpenFD10.InitialDirectory = ".\Rounds"
@@ -229,7 +229,7 @@ Partial Public Class Form1
             Case 3 : ShowPAR(4)
         End Select
     End Sub
-    Private Sub cmbShowR5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbShowR5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbShowR5.SelectedIndexChanged
         Select Case cmbShowR5.SelectedIndex
             Case 0 : ShowStrokes(5)
             Case 1 : ShowPutts(5)
@@ -237,7 +237,7 @@ Partial Public Class Form1
             Case 3 : ShowPAR(5)
         End Select
     End Sub
-    Private Sub cmbShowR6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbShowR6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbShowR6.SelectedIndexChanged
         Select Case cmbShowR6.SelectedIndex
             Case 0 : ShowStrokes(6)
             Case 1 : ShowPutts(6)
@@ -245,7 +245,7 @@ Partial Public Class Form1
             Case 3 : ShowPAR(6)
         End Select
     End Sub
-    Private Sub cmbShowR7_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbShowR7_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbShowR7.SelectedIndexChanged
         Select Case cmbShowR7.SelectedIndex
             Case 0 : ShowStrokes(7)
             Case 1 : ShowPutts(7)
@@ -253,7 +253,7 @@ Partial Public Class Form1
             Case 3 : ShowPAR(7)
         End Select
     End Sub
-    Private Sub cmbShowR8_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbShowR8_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbShowR8.SelectedIndexChanged
         Select Case cmbShowR8.SelectedIndex
             Case 0 : ShowStrokes(8)
             Case 1 : ShowPutts(8)
@@ -261,7 +261,7 @@ Partial Public Class Form1
             Case 3 : ShowPAR(8)
         End Select
     End Sub
-    Private Sub cmbShowR9_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbShowR9_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbShowR9.SelectedIndexChanged
         Select Case cmbShowR9.SelectedIndex
             Case 0 : ShowStrokes(9)
             Case 1 : ShowPutts(9)
@@ -269,7 +269,7 @@ Partial Public Class Form1
             Case 3 : ShowPAR(9)
         End Select
     End Sub
-    Private Sub cmbShowR10_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbShowR10_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbShowR10.SelectedIndexChanged
         Select Case cmbShowR10.SelectedIndex
             Case 0 : ShowStrokes(10)
             Case 1 : ShowPutts(10)
