@@ -381,9 +381,13 @@ Partial Public Class Form1
                     'in sp we only add the strokes.
                     strBoxName = "R" & RoundNumber & "S" & j
                     intStrokeIndex = FindStringIndex(strBoxName, ControlName)
-                    ' Stroke play adds the raw strokes of all 18 boxes with no handicap applied,
-                    ' so every box must hold a whole number here.
-                    ScoreSP = ScoreSP + CInt(Controls(ControlIndex(intStrokeIndex)).Text)
+                    ' Stroke play adds the raw strokes with no handicap applied; holes marked "/"
+                    ' are skipped, and the Stableford colours of an earlier round are cleared.
+                    Controls(ControlIndex(intStrokeIndex)).BackColor = SystemColors.Window
+                    Controls(ControlIndex(intStrokeIndex)).ForeColor = SystemColors.WindowText
+                    If Controls(ControlIndex(intStrokeIndex)).Text <> "/" Then
+                        ScoreSP = ScoreSP + CInt(Controls(ControlIndex(intStrokeIndex)).Text)
+                    End If
                     j = j + 1 ' go to next hole
                 Loop
 

@@ -58,6 +58,11 @@ Public Class RowTests
 
         Assert.Equal("SP", main.R2Mode.Text)
         Assert.Equal("91str.", main.R2SFscore.Text)
+
+        ' A hole picked up (99, shown as "/") is left out of the total, with no error.
+        Dim pickedUp = EditedRound(Sub(round) round.Root.Element("Playmode").Value = "Strokeplay")
+        Assert.Null(CloseModal(Sub() ChooseFile(main.OpenFD2, pickedUp)))
+        Assert.Equal("86str.", main.R2SFscore.Text)
     End Sub
 
     <Fact>
