@@ -21,7 +21,7 @@ Partial Public Class Form1
             ' The name is turned into a position in ControlName, and ControlIndex turns that
             ' position into the control's index in Me.Controls.
             intIndex = FindStringIndex(strBoxName, ControlName)
-            Me.Controls(ControlIndex(intIndex)).Text = (Rstrokes(Roundnumber, a))
+            Me.Controls(ControlIndex(intIndex)).Text = Rstrokes(Roundnumber, a)
             a = a + 1
         Loop While a < 19
     End Sub
@@ -35,7 +35,7 @@ Partial Public Class Form1
         Do
             strBoxName = "R" & Roundnumber & "S" & a
             intIndex = FindStringIndex(strBoxName, ControlName)
-            Me.Controls(ControlIndex(intIndex)).Text = (Rextra(Roundnumber, a))
+            Me.Controls(ControlIndex(intIndex)).Text = Rextra(Roundnumber, a)
             a = a + 1
         Loop While a < 19
     End Sub
@@ -48,7 +48,7 @@ Partial Public Class Form1
         Do
             strBoxName = "R" & Roundnumber & "S" & a
             intIndex = FindStringIndex(strBoxName, ControlName)
-            Me.Controls(ControlIndex(intIndex)).Text = (Rpar(Roundnumber, a))
+            Me.Controls(ControlIndex(intIndex)).Text = Rpar(Roundnumber, a)
             a = a + 1
         Loop While a < 19
     End Sub

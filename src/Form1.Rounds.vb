@@ -80,34 +80,34 @@ Partial Public Class Form1
     ''' whatever that slot held before.
     ''' </summary>
     Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD.FileOk
-        ReadRound(OpenFD.FileName.ToString, 1)
+        ReadRound(OpenFD.FileName, 1)
     End Sub
     Private Sub OpenFileDialog2_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD2.FileOk
-        ReadRound(OpenFD2.FileName.ToString, 2)
+        ReadRound(OpenFD2.FileName, 2)
     End Sub
     Private Sub OpenFileDialog3_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD3.FileOk
-        ReadRound(OpenFD3.FileName.ToString, 3)
+        ReadRound(OpenFD3.FileName, 3)
     End Sub
     Private Sub OpenFileDialog4_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD4.FileOk
-        ReadRound(OpenFD4.FileName.ToString, 4)
+        ReadRound(OpenFD4.FileName, 4)
     End Sub
     Private Sub OpenFileDialog5_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD5.FileOk
-        ReadRound(OpenFD5.FileName.ToString, 5)
+        ReadRound(OpenFD5.FileName, 5)
     End Sub
     Private Sub OpenFileDialog6_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD6.FileOk
-        ReadRound(OpenFD6.FileName.ToString, 6)
+        ReadRound(OpenFD6.FileName, 6)
     End Sub
     Private Sub OpenFileDialog7_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD7.FileOk
-        ReadRound(OpenFD7.FileName.ToString, 7)
+        ReadRound(OpenFD7.FileName, 7)
     End Sub
     Private Sub OpenFileDialog8_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD8.FileOk
-        ReadRound(OpenFD8.FileName.ToString, 8)
+        ReadRound(OpenFD8.FileName, 8)
     End Sub
     Private Sub OpenFileDialog9_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD9.FileOk
-        ReadRound(OpenFD9.FileName.ToString, 9)
+        ReadRound(OpenFD9.FileName, 9)
     End Sub
     Private Sub OpenFileDialog10_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD10.FileOk
-        ReadRound(OpenFD10.FileName.ToString, 10)
+        ReadRound(OpenFD10.FileName, 10)
     End Sub
 
 #End Region
@@ -448,9 +448,7 @@ Partial Public Class Form1
     ''' Gives the position of the first exact match, or -1 when the name is not listed.
     ''' </summary>
     Public Function FindStringIndex(ByVal word As String, ByVal ArrayToSearch As String()) As Integer
-        Dim thisIndex As Integer
-        thisIndex = Array.IndexOf(ArrayToSearch, word)
-        Return thisIndex
+        Return Array.IndexOf(ArrayToSearch, word)
     End Function
 
 #End Region
@@ -463,7 +461,7 @@ Partial Public Class Form1
     Private Sub ShowPutts(ByVal Roundnumber)
         Dim j As Integer = 1 ' Start at 1 base
         Do While j <= 18
-            strBoxName = "R" & Roundnumber & "S" & CStr(j)
+            strBoxName = "R" & Roundnumber & "S" & j
             intIndex = FindStringIndex(strBoxName, ControlName)
             ' A slot that has never been loaded holds Nothing here, so its boxes end up empty.
             Controls(ControlIndex(intIndex)).Text = Rputts(Roundnumber, j)

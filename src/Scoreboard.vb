@@ -8,7 +8,7 @@ Public Class ScoreBoard
         Dim i As Integer
         Dim Ctrl As Control
         Dim varName As String
-        Dim J As Integer
+        Dim j As Integer
         ' Room for 121 names; the form holds 72 text boxes (PH, E, S, P for 18 holes), so the rest
         ' stay Nothing.
         Dim TBnames(120) As String
@@ -66,8 +66,6 @@ Public Class ScoreBoard
 
         ' De totaalscore
         Dim stableford As Integer
-        ' Het resultaat in putten van 1 hole
-        Dim putrs As Integer
         ' score (strokes)
         Dim strkes As String
         ' par
@@ -81,7 +79,6 @@ Public Class ScoreBoard
         If Mode.Text = "Stableford" Then
             ' afhandeling van totaalpunten bij de stablefordversie
             stableford = 0
-            putrs = 0
             For i = 1 To 18
                 varName = "S" & i   'de naam van de textboxcontrol
                 holenum = FindStringIndex(varName, TBnames)
