@@ -12,45 +12,45 @@ Partial Public Class Form1
     ''' list every such box.
     ''' </summary>
     Private Sub ShowStrokes(ByVal Roundnumber)
-        Dim a As Integer
-        a = 1
+        Dim hole As Integer
+        hole = 1
         ' The body runs before the test, so holes 1 through 18 are filled and the loop stops once
-        ' a reaches 19.
+        ' hole reaches 19.
         Do
-            strBoxName = "R" & Roundnumber & "S" & a
+            strBoxName = "R" & Roundnumber & "S" & hole
             ' The name is turned into a position in ControlName, and ControlIndex turns that
             ' position into the control's index in Me.Controls.
             intIndex = FindStringIndex(strBoxName, ControlName)
-            Me.Controls(ControlIndex(intIndex)).Text = Rstrokes(Roundnumber, a)
-            a = a + 1
-        Loop While a < 19
+            Me.Controls(ControlIndex(intIndex)).Text = Rstrokes(Roundnumber, hole)
+            hole = hole + 1
+        Loop While hole < 19
     End Sub
     ''' <summary>
     ''' Uses the same "R&lt;round&gt;S&lt;hole&gt;" boxes as ShowStrokes, so whichever Show routine
     ''' ran last decides what the boxes hold.
     ''' </summary>
     Private Sub ShowExtras(ByVal Roundnumber)
-        Dim a As Integer
-        a = 1
+        Dim hole As Integer
+        hole = 1
         Do
-            strBoxName = "R" & Roundnumber & "S" & a
+            strBoxName = "R" & Roundnumber & "S" & hole
             intIndex = FindStringIndex(strBoxName, ControlName)
-            Me.Controls(ControlIndex(intIndex)).Text = Rextra(Roundnumber, a)
-            a = a + 1
-        Loop While a < 19
+            Me.Controls(ControlIndex(intIndex)).Text = Rextra(Roundnumber, hole)
+            hole = hole + 1
+        Loop While hole < 19
     End Sub
     ''' <summary>
     ''' Same boxes and hole range as ShowStrokes, filled from Rpar.
     ''' </summary>
     Private Sub ShowPAR(ByVal Roundnumber)
-        Dim a As Integer
-        a = 1
+        Dim hole As Integer
+        hole = 1
         Do
-            strBoxName = "R" & Roundnumber & "S" & a
+            strBoxName = "R" & Roundnumber & "S" & hole
             intIndex = FindStringIndex(strBoxName, ControlName)
-            Me.Controls(ControlIndex(intIndex)).Text = Rpar(Roundnumber, a)
-            a = a + 1
-        Loop While a < 19
+            Me.Controls(ControlIndex(intIndex)).Text = Rpar(Roundnumber, hole)
+            hole = hole + 1
+        Loop While hole < 19
     End Sub
     ''' <summary>
     ''' Fills all ten round selectors with the same four choices and selects the first.
@@ -298,99 +298,99 @@ Partial Public Class Form1
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         ' Opens a scorecard for round 1 only if a player name is loaded for it. Each click creates
         ' a new ScoreBoard window.
-        Dim a As ScoreBoard
-        Dim b As Integer = 1
+        Dim ScoreCard As ScoreBoard
+        Dim RoundNumber As Integer = 1
         ' In Visual Basic, a Nothing string compares equal to "", so an unset entry is skipped the
         ' same way as an empty one. Rplayer must still be allocated up to index 10, or the lookup
         ' fails.
-        If Rplayer(b) <> "" Then
-            a = New ScoreBoard
+        If Rplayer(RoundNumber) <> "" Then
+            ScoreCard = New ScoreBoard
             ' ShowScore is called before Show, so the window already has the round's data when it
             ' first appears.
-            a.ShowScore(b)
-            a.Show()
+            ScoreCard.ShowScore(RoundNumber)
+            ScoreCard.Show()
         End If
     End Sub
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
-        Dim a As ScoreBoard
-        Dim b As Integer = 2
-        If Rplayer(b) <> "" Then
-            a = New ScoreBoard
-            a.ShowScore(b)
-            a.Show()
+        Dim ScoreCard As ScoreBoard
+        Dim RoundNumber As Integer = 2
+        If Rplayer(RoundNumber) <> "" Then
+            ScoreCard = New ScoreBoard
+            ScoreCard.ShowScore(RoundNumber)
+            ScoreCard.Show()
         End If
     End Sub
     Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
-        Dim a As ScoreBoard
-        Dim b As Integer = 3
-        If Rplayer(b) <> "" Then
-            a = New ScoreBoard
-            a.ShowScore(b)
-            a.Show()
+        Dim ScoreCard As ScoreBoard
+        Dim RoundNumber As Integer = 3
+        If Rplayer(RoundNumber) <> "" Then
+            ScoreCard = New ScoreBoard
+            ScoreCard.ShowScore(RoundNumber)
+            ScoreCard.Show()
         End If
     End Sub
     Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
-        Dim a As ScoreBoard
-        Dim b As Integer = 4
-        If Rplayer(b) <> "" Then
-            a = New ScoreBoard
-            a.ShowScore(b)
-            a.Show()
+        Dim ScoreCard As ScoreBoard
+        Dim RoundNumber As Integer = 4
+        If Rplayer(RoundNumber) <> "" Then
+            ScoreCard = New ScoreBoard
+            ScoreCard.ShowScore(RoundNumber)
+            ScoreCard.Show()
         End If
     End Sub
     Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
-        Dim a As ScoreBoard
-        Dim b As Integer = 5
-        If Rplayer(b) <> "" Then
-            a = New ScoreBoard
-            a.ShowScore(b)
-            a.Show()
+        Dim ScoreCard As ScoreBoard
+        Dim RoundNumber As Integer = 5
+        If Rplayer(RoundNumber) <> "" Then
+            ScoreCard = New ScoreBoard
+            ScoreCard.ShowScore(RoundNumber)
+            ScoreCard.Show()
         End If
     End Sub
     Private Sub PictureBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox6.Click
-        Dim a As ScoreBoard
-        Dim b As Integer = 6
-        If Rplayer(b) <> "" Then
-            a = New ScoreBoard
-            a.ShowScore(b)
-            a.Show()
+        Dim ScoreCard As ScoreBoard
+        Dim RoundNumber As Integer = 6
+        If Rplayer(RoundNumber) <> "" Then
+            ScoreCard = New ScoreBoard
+            ScoreCard.ShowScore(RoundNumber)
+            ScoreCard.Show()
         End If
     End Sub
     Private Sub PictureBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox7.Click
-        Dim a As ScoreBoard
-        Dim b As Integer = 7
-        If Rplayer(b) <> "" Then
-            a = New ScoreBoard
-            a.ShowScore(b)
-            a.Show()
+        Dim ScoreCard As ScoreBoard
+        Dim RoundNumber As Integer = 7
+        If Rplayer(RoundNumber) <> "" Then
+            ScoreCard = New ScoreBoard
+            ScoreCard.ShowScore(RoundNumber)
+            ScoreCard.Show()
         End If
     End Sub
     Private Sub PictureBox8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox8.Click
-        Dim a As ScoreBoard
-        Dim b As Integer = 8
-        If Rplayer(b) <> "" Then
-            a = New ScoreBoard
-            a.ShowScore(b)
-            a.Show()
+        Dim ScoreCard As ScoreBoard
+        Dim RoundNumber As Integer = 8
+        If Rplayer(RoundNumber) <> "" Then
+            ScoreCard = New ScoreBoard
+            ScoreCard.ShowScore(RoundNumber)
+            ScoreCard.Show()
         End If
     End Sub
     Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox9.Click
-        Dim a As ScoreBoard
-        Dim b As Integer = 9
-        If Rplayer(b) <> "" Then
-            a = New ScoreBoard
-            a.ShowScore(b)
-            a.Show()
+        Dim ScoreCard As ScoreBoard
+        Dim RoundNumber As Integer = 9
+        If Rplayer(RoundNumber) <> "" Then
+            ScoreCard = New ScoreBoard
+            ScoreCard.ShowScore(RoundNumber)
+            ScoreCard.Show()
         End If
 
     End Sub
     Private Sub PictureBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox10.Click
-        Dim a As ScoreBoard
-        Dim b As Integer = 10
-        If Rplayer(b) <> "" Then
-            a = New ScoreBoard
-            a.ShowScore(b)
-            a.Show()
+        Dim ScoreCard As ScoreBoard
+        Dim RoundNumber As Integer = 10
+        If Rplayer(RoundNumber) <> "" Then
+            ScoreCard = New ScoreBoard
+            ScoreCard.ShowScore(RoundNumber)
+            ScoreCard.Show()
         End If
     End Sub
 

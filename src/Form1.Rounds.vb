@@ -79,34 +79,34 @@ Partial Public Class Form1
     ''' Each of the ten dialogs is tied to a fixed round slot, so a newly chosen file replaces
     ''' whatever that slot held before.
     ''' </summary>
-    Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD.FileOk
+    Private Sub OpenFD_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD.FileOk
         ReadRound(OpenFD.FileName, 1)
     End Sub
-    Private Sub OpenFileDialog2_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD2.FileOk
+    Private Sub OpenFD2_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD2.FileOk
         ReadRound(OpenFD2.FileName, 2)
     End Sub
-    Private Sub OpenFileDialog3_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD3.FileOk
+    Private Sub OpenFD3_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD3.FileOk
         ReadRound(OpenFD3.FileName, 3)
     End Sub
-    Private Sub OpenFileDialog4_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD4.FileOk
+    Private Sub OpenFD4_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD4.FileOk
         ReadRound(OpenFD4.FileName, 4)
     End Sub
-    Private Sub OpenFileDialog5_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD5.FileOk
+    Private Sub OpenFD5_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD5.FileOk
         ReadRound(OpenFD5.FileName, 5)
     End Sub
-    Private Sub OpenFileDialog6_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD6.FileOk
+    Private Sub OpenFD6_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD6.FileOk
         ReadRound(OpenFD6.FileName, 6)
     End Sub
-    Private Sub OpenFileDialog7_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD7.FileOk
+    Private Sub OpenFD7_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD7.FileOk
         ReadRound(OpenFD7.FileName, 7)
     End Sub
-    Private Sub OpenFileDialog8_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD8.FileOk
+    Private Sub OpenFD8_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD8.FileOk
         ReadRound(OpenFD8.FileName, 8)
     End Sub
-    Private Sub OpenFileDialog9_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD9.FileOk
+    Private Sub OpenFD9_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD9.FileOk
         ReadRound(OpenFD9.FileName, 9)
     End Sub
-    Private Sub OpenFileDialog10_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD10.FileOk
+    Private Sub OpenFD10_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFD10.FileOk
         ReadRound(OpenFD10.FileName, 10)
     End Sub
 
