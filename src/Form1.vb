@@ -5,11 +5,6 @@ Partial Public Class Form1
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' WithEvents lets Handles clauses attach to these fields. Assigning a new instance to one of
-    ''' them moves its handlers from the old object to the new one, and assigning Nothing detaches
-    ''' them.
-    ''' </summary>
     Friend WithEvents OpenFD As System.Windows.Forms.OpenFileDialog
     Friend WithEvents Button1 As System.Windows.Forms.Button
     ''' <summary>
@@ -36,10 +31,6 @@ Partial Public Class Form1
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents R1Mode As System.Windows.Forms.TextBox
     Friend WithEvents R1SFscore As System.Windows.Forms.TextBox
-    ''' <summary>
-    ''' The order in which the boxes are declared has no effect on position, tab order or stacking.
-    ''' Those come from Location, TabIndex and the order in which controls are added to the form.
-    ''' </summary>
     Friend WithEvents R1S18 As System.Windows.Forms.TextBox
     Friend WithEvents R1S17 As System.Windows.Forms.TextBox
     Friend WithEvents R1S16 As System.Windows.Forms.TextBox
@@ -60,10 +51,6 @@ Partial Public Class Form1
     Friend WithEvents Label16 As System.Windows.Forms.Label
     Friend WithEvents Label17 As System.Windows.Forms.Label
     Friend WithEvents R1RoundDate As System.Windows.Forms.TextBox
-    ''' <summary>
-    ''' ToolTip1, ToolTipForm and ToolTip2 to ToolTip10 are separate components. Tip text is stored
-    ''' per ToolTip instance, so text set on one of them never appears through another.
-    ''' </summary>
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
     Friend WithEvents ToolTipForm As System.Windows.Forms.ToolTip
     Friend WithEvents Label18 As System.Windows.Forms.Label
@@ -99,8 +86,7 @@ Partial Public Class Form1
     Friend WithEvents OpenFD2 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents ToolTip2 As System.Windows.Forms.ToolTip
     ''' <summary>
-    ''' There is one combo box per round, cmbShowR1 to cmbShowR10, declared in pairs with the higher
-    ''' number first.
+    ''' There is one combo box per round, cmbShowR1 to cmbShowR10.
     ''' </summary>
     Friend WithEvents cmbShowR1 As System.Windows.Forms.ComboBox
     Friend WithEvents cmbShowR2 As System.Windows.Forms.ComboBox
@@ -265,15 +251,8 @@ Partial Public Class Form1
     Friend WithEvents About As System.Windows.Forms.Button
     Friend WithEvents Label32 As System.Windows.Forms.Label
 
-    ''' <summary>
-    ''' intIndex and intStrokeIndex start at 0. As form-level fields they keep their values between
-    ''' calls, unlike local variables.
-    ''' </summary>
     Private intIndex As Integer
     Private intStrokeIndex As Integer
-    ''' <summary>
-    ''' strBoxName starts as Nothing until it is assigned.
-    ''' </summary>
     Private strBoxName As String
 
 End Class
